@@ -1,7 +1,27 @@
 Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
+    Dim Conn As New OleDbConnection(ConStr)
+    Dim SQlstr As String = "select * from totalq"
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Dad As New OleDbDataAdapter(SQlstr, Conn)
+        Dad.Fill(DataSet1, "totalq")
+        TextBox1.DataBindings.Add("Text", DataSet1, "totalq.item_title")
+        Call position()
+    End Sub
+
+    ' Empties the window and door choices on the tab pages, which the loops of Button3 do not
+    ' reach. Button1 reads SelectedIndex, so it is set back to -1 as well as the text.
+    Sub clear_tabs()
+        Dim t As TabPage
+        Dim c As Control
+        For Each t In TabControl1.TabPages
+            For Each c In t.Controls
+                If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = -1 : c.Text = ""
+            Next
+        Next
+    End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' This resets the form for a new item: adding is enabled again and this button is disabled
@@ -157,7 +177,7 @@ Partial Public Class Form1
         Call position()
     End Sub
 
-    Private Sub FinishrequirementsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FinishrequirementsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishrequirementsToolStripMenuItem.Click
 
     End Sub
 
@@ -514,7 +534,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         ' The ceiling filters select ceiling_kind and ceiling_amount and match on ceiling_kind.
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
@@ -526,7 +546,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
 
@@ -537,7 +557,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
 
@@ -548,7 +568,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
 
@@ -559,7 +579,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
 
@@ -570,7 +590,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         required_1 = " , ceiling_kind AS  [تشطيب السقف ], ceiling_amount  AS [الكمية] "
         required_2 = "  ceiling_amount   )  "
 
@@ -595,7 +615,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub WallPlasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WallPlasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WallPlasterToolStripMenuItem.Click
         required_1 = " , wall_plaster_amount  AS [الكمية] "
         required_2 = "  wall_plaster_amount   )  "
 
@@ -607,7 +627,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub OpenAnAutoCadDrawingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenAnAutoCadDrawingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenAnAutoCadDrawingToolStripMenuItem.Click
 
         Dim theSource As String
         Dim theDialog As New OpenFileDialog
@@ -633,23 +653,23 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MakeABackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MakeABackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakeABackupToolStripMenuItem.Click
         ' The copy goes to a folder named by day (ddMMyy) with a subfolder named by time (hhmmss).
         ' Backups taken on the same day in different seconds land in separate folders.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath & "\norlanix.mdb", Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "hhmmss") & "\" & "norlanix.mdb")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath & "\roba.mdb", Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "hhmmss") & "\" & "roba.mdb")
         ' The reported path is rebuilt from the same format strings, so it must be kept in step
         ' with the copy destination above.
         MsgBox("Successfully transported to " & Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "hhmmss"))
     End Sub
 
-    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         ' noneed is set before Dialog26 is created so the dialog sees it when it starts.
         noneed = True
         Dim d26 As New Dialog26
         d26.ShowDialog()
     End Sub
 
-    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
 
         Dim d27 As New Dialog27
         ' ShowDialog blocks, so this form is hidden only after Dialog27 has closed.
@@ -657,7 +677,7 @@ Partial Public Class Form1
         Me.Hide()
     End Sub
 
-    Private Sub CleanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CleanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanToolStripMenuItem.Click
 
         ' Cancel does nothing. Only OK goes on to remove every row.
         If MsgBox("Are You sure , All data for finishes Estimating will never be recovered!!!", MsgBoxStyle.OkCancel, "Final decision ") = MsgBoxResult.Cancel Then
@@ -687,20 +707,42 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MasonryEstimatingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MasonryEstimatingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MasonryEstimatingToolStripMenuItem.Click
         Dim f9 As New Form9
         f9.Show()
         Me.Hide()
     End Sub
 
-    Private Sub AboutEstimationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutEstimationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutEstimationToolStripMenuItem.Click
         Dim f21 As New Form21
         f21.Show()
     End Sub
 
-    Private Sub HowToBeginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HowToBeginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToBeginToolStripMenuItem.Click
         ' The help page is how.mht next to the executable and is opened in Internet Explorer.
-        Process.Start("iexplore.exe", Application.StartupPath + "\how.mht")
+        ' The path is quoted so that it reaches the browser whole, spaces and backslashes too.
+        Process.Start("iexplore.exe", """" + Application.StartupPath + "\how.mht""")
+    End Sub
+
+    ' The sizes of the windows (w) and doors (d, v) that Button1 takes off, and the levels.
+    Private Sub WindowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsToolStripMenuItem.Click
+        Dim frm_w As New Form2
+        frm_w.Show()
+    End Sub
+
+    Private Sub DoorsDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoorsDToolStripMenuItem.Click
+        Dim frm_d As New Form3
+        frm_d.Show()
+    End Sub
+
+    Private Sub DoorsVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoorsVToolStripMenuItem.Click
+        Dim frm_v As New Form4
+        frm_v.Show()
+    End Sub
+
+    Private Sub LevelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsToolStripMenuItem.Click
+        Dim frm_levels As New Form7
+        frm_levels.Show()
     End Sub
 
 End Class

@@ -22,5 +22,6 @@ Module Module1
     Public required_1 As String
     Public required_2 As String
     Public req_sql As String
+    Public req_value As String
     Public noneed As Boolean
 End Module

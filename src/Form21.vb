@@ -1,0 +1,14 @@
+''' <summary>
+''' About: the program's name and version.
+''' </summary>
+Public Class Form21
+
+    Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label1.Text = My.Application.Info.ProductName
+        Label2.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

@@ -37,6 +37,8 @@ Partial Public Class Form1
 
         Dim l As Control
         For Each l In Me.Controls
+            ' Button1 reads SelectedIndex, which an emptied text leaves as it was.
+            If TypeOf l Is ComboBox Then CType(l, ComboBox).SelectedIndex = -1
             If TypeOf l Is ComboBox Then l.Text = ""
         Next
         clear_tabs()

@@ -19,7 +19,7 @@ Namespace Global.System.Data.OleDb
             Dim isNew As Boolean = Not IO.File.Exists(file)
             Sqlite = New SqliteConnection("Data Source=" & file)
             If isNew Then
-                Dim schema As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(OleDbConnection).Assembly.Location), "roba.sql")
+                Dim schema As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "roba.sql")
                 Sqlite.Open()
                 Dim create As New SqliteCommand(IO.File.ReadAllText(schema), Sqlite)
                 create.ExecuteNonQuery()

@@ -79,16 +79,16 @@ Friend Module Helpers
 End Module
 
 ' Answers each message box (under Mono a form of Application.OpenForms) with the button named
-' Answer, and keeps its caption and text in Shown.
+' Answer, and keeps its text in Shown.
 Friend Class MsgBoxes
     Implements IDisposable
     Public ReadOnly Shown As New List(Of String)
-    Public Answer As String = "OK"
+    Private ReadOnly Answer As String
     Private ReadOnly seen As New HashSet(Of Form)
     Private WithEvents Timer As New Timer With {.Interval = 30, .Enabled = True}
 
-    Sub New(Optional ByVal answer As String = "OK")
-        Me.Answer = answer
+    Sub New(Optional ByVal reply As String = "OK")
+        Answer = reply
     End Sub
 
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick

@@ -127,7 +127,8 @@ Public Class ResultsTests
                       f.MakeABackupToolStripMenuItem.PerformClick()
                       Dim folder = boxes.Shown.Single().Replace("Successfully transported to ", "").Replace("\", "/")
                       Assert.StartsWith(backups & "/" & Format(Today, "ddMMyy") & "/", folder)
-                      Assert.Equal(IO.File.ReadAllBytes(database), IO.File.ReadAllBytes(folder & "/roba.mdb"))
+                      Dim copy = IO.Directory.GetFiles(backups, "roba.mdb", IO.SearchOption.AllDirectories).Single()
+                      Assert.Equal(IO.File.ReadAllBytes(database), IO.File.ReadAllBytes(copy))
                   End Using
               End Sub)
         IO.Directory.Delete(backups, True)

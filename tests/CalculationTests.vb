@@ -100,13 +100,12 @@ Public Class CalculationTests
         RunUI(Sub()
                   NewDatabase()
                   Dim f = StartMain()
-                  Dim cases = {(Sub() w(3, 2) = 2.5, "Repair the third dimension of w3", GetType(Form2)),
+                  Dim cases = {(Sub() w(3, 2) = 3.5, "Repair the third dimension of w3", GetType(Form2)),
                                (Sub() d(5, 2) = 3.5, "Repair the height  of d5", GetType(Form3)),
                                (Sub() v(7, 2) = 3.5, "Repair the height  of v7", GetType(Form4))}
                   For Each c In cases
                       NewDatabase()
                       c.Item1()
-                      w(3, 3) = 0.9
                       Using boxes As New MsgBoxes()
                           Calculate(f, "0.1", 0)
                           Assert.Equal({c.Item2}, boxes.Shown)

@@ -133,15 +133,18 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("?", Trim(TextBox6.Text).ToString)
             cmd.Parameters.AddWithValue("?", Trim(ComboBox40.Text).ToString)
             cmd.Parameters.AddWithValue("?", Trim(TextBox7.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox8.Text).ToString)
+            cmd.Parameters.AddWithValue("?", Trim(TextBox10.Text).ToString)
             cmd.Parameters.AddWithValue("?", Trim(TextBox8.Text).ToString)
             cmd.Parameters.AddWithValue("?", Trim(ComboBox41.Text).ToString)
             cmd.Parameters.AddWithValue("?", Trim(TextBox2.Text).ToString)
 
             ' The insert has to complete before the data set is cleared and refilled below.
-            cmd.ExecuteNonQuery() '(LAZEM TGEE HNAAA 3SHAN YEDELHA EL INSERT
-            Call position()
-            Conn.Close()
+            Try
+                cmd.ExecuteNonQuery() '(LAZEM TGEE HNAAA 3SHAN YEDELHA EL INSERT
+                Call position()
+            Finally
+                Conn.Close()
+            End Try
             ' Fill adds rows to whatever the table already holds. Without this Clear, rows loaded
             ' earlier would show up again beside the fresh ones.
             DataSet1.Clear() '3SHAN TFADY EL DATASET ELLI HY MAWGOODA ABL EL DAM
@@ -656,12 +659,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MakeABackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakeABackupToolStripMenuItem.Click
-        ' The copy goes to a folder named by day (ddMMyy) with a subfolder named by time (hhmmss).
+        ' The copy goes to a folder named by day (ddMMyy) with a subfolder named by 24-hour time (HHmmss).
         ' Backups taken on the same day in different seconds land in separate folders.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath & "\roba.mdb", Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "hhmmss") & "\" & "roba.mdb")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath & "\roba.mdb", Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "HHmmss") & "\" & "roba.mdb")
         ' The reported path is rebuilt from the same format strings, so it must be kept in step
         ' with the copy destination above.
-        MsgBox("Successfully transported to " & Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "hhmmss"))
+        MsgBox("Successfully transported to " & Application.StartupPath & "\Back up\" & Format(Today, "ddMMyy") & "\" & Format(Now, "HHmmss"))
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click

@@ -48,6 +48,8 @@ Partial Class Form1
         Me.TextBox8 = New System.Windows.Forms.TextBox()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.TextBox10 = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -372,6 +374,21 @@ Partial Class Form1
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(150, 20)
         Me.TextBox7.TabIndex = 25
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(400, 248)
+        Me.Label25.Name = "Label25"
+        Me.Label25.TabIndex = 82
+        Me.Label25.Text = "Wall plaster"
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Location = New System.Drawing.Point(560, 245)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(150, 20)
+        Me.TextBox10.TabIndex = 83
         '
         'Button1
         '
@@ -1210,6 +1227,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TextBox10)
+        Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.TextBox7)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.TextBox8)

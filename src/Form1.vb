@@ -216,9 +216,9 @@ Partial Public Class Form1
                 Else
                     Ceiling_amount = Val(TextBox3.Text) - (Val(TextBox4.Text) - 0.18) * 0.045
                 End If
-            ' These are the same formulas as choice 6. Choices 7 and 14 are also paired, as are 8,
-            ' 11 and 16.
-            Case 15
+            ' These are the same formulas as choice 6; stone, marble or tiles (18) are taken as
+            ' thick as skirting 20. Choices 7 and 14 are also paired, as are 8, 11 and 16.
+            Case 15, 18
                 floor_amount = Val(TextBox3.Text) - 0.045 * Val(TextBox4.Text)
                 Wall_Paint_amount = (item_height - 0.02) * (Val(TextBox4.Text) - 0.22)
                 If previous_height = item_height Then
@@ -323,8 +323,7 @@ Partial Public Class Form1
                     Ceiling_amount = Val(TextBox3.Text) - (Val(TextBox4.Text) - 0.48) * 0.12
                 End If
         End Select
-        ' A choice with no Case above, such as 18, leaves the four amounts at whatever they held
-        ' before; every completed run resets them to 0. w1, w2, w3 and j are cleared here before
+        ' Every choice of the list has a Case above. w1, w2, w3 and j are cleared here before
         ' the window blocks reuse them.
         w1 = 0
         w2 = 0
@@ -460,9 +459,8 @@ Partial Public Class Form1
 
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox7.Text) * (d(Val(ComboBox25.SelectedIndex) + 1, 1) * d(Val(ComboBox25.SelectedIndex) + 1, 2))
         End If
-        ' A door exactly as tall as previous_height passes neither this test nor the one above, so
-        ' it adds nothing to either total.
-        If Val(ComboBox25.SelectedIndex) + 1 > 0 And d(Val(ComboBox25.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox7.SelectedIndex) + 1 > 0 Then
+        ' A door exactly as tall as previous_height is taken off whole here.
+        If Val(ComboBox25.SelectedIndex) + 1 > 0 And d(Val(ComboBox25.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox7.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox7.Text) * d(Val(ComboBox25.SelectedIndex) + 1, 1) * d(Val(ComboBox25.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox7.Text) * (d(Val(ComboBox25.SelectedIndex) + 1, 1) * d(Val(ComboBox25.SelectedIndex) + 1, 2))
@@ -473,7 +471,7 @@ Partial Public Class Form1
             area_floor_back = area_floor_back + Val(ComboBox8.Text) * previous_height * d(Val(ComboBox26.SelectedIndex) + 1, 1)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox8.Text) * (d(Val(ComboBox26.SelectedIndex) + 1, 1) * d(Val(ComboBox26.SelectedIndex) + 1, 2))
         End If
-        If Val(ComboBox26.SelectedIndex) + 1 > 0 And d(Val(ComboBox26.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox8.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox26.SelectedIndex) + 1 > 0 And d(Val(ComboBox26.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox8.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox8.Text) * d(Val(ComboBox26.SelectedIndex) + 1, 1) * d(Val(ComboBox26.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox8.Text) * (d(Val(ComboBox26.SelectedIndex) + 1, 1) * d(Val(ComboBox26.SelectedIndex) + 1, 2))
@@ -485,7 +483,7 @@ Partial Public Class Form1
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox9.Text) * (d(Val(ComboBox27.SelectedIndex) + 1, 1) * d(Val(ComboBox27.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox27.SelectedIndex) + 1 > 0 And d(Val(ComboBox27.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox9.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox27.SelectedIndex) + 1 > 0 And d(Val(ComboBox27.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox9.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox9.Text) * d(Val(ComboBox27.SelectedIndex) + 1, 1) * d(Val(ComboBox27.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox9.Text) * (d(Val(ComboBox27.SelectedIndex) + 1, 1) * d(Val(ComboBox27.SelectedIndex) + 1, 2))
@@ -497,7 +495,7 @@ Partial Public Class Form1
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox10.Text) * (d(Val(ComboBox28.SelectedIndex) + 1, 1) * d(Val(ComboBox28.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox28.SelectedIndex) + 1 > 0 And d(Val(ComboBox28.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox10.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox28.SelectedIndex) + 1 > 0 And d(Val(ComboBox28.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox10.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox10.Text) * d(Val(ComboBox28.SelectedIndex) + 1, 1) * d(Val(ComboBox28.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox10.Text) * (d(Val(ComboBox28.SelectedIndex) + 1, 1) * d(Val(ComboBox28.SelectedIndex) + 1, 2))
@@ -509,7 +507,7 @@ Partial Public Class Form1
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox11.Text) * (d(Val(ComboBox29.SelectedIndex) + 1, 1) * d(Val(ComboBox29.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox29.SelectedIndex) + 1 > 0 And d(Val(ComboBox29.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox11.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox29.SelectedIndex) + 1 > 0 And d(Val(ComboBox29.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox11.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox11.Text) * d(Val(ComboBox29.SelectedIndex) + 1, 1) * d(Val(ComboBox29.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox11.Text) * (d(Val(ComboBox29.SelectedIndex) + 1, 1) * d(Val(ComboBox29.SelectedIndex) + 1, 2))
@@ -521,7 +519,7 @@ Partial Public Class Form1
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox12.Text) * (d(Val(ComboBox30.SelectedIndex) + 1, 1) * d(Val(ComboBox30.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox30.SelectedIndex) + 1 > 0 And d(Val(ComboBox30.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox12.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox30.SelectedIndex) + 1 > 0 And d(Val(ComboBox30.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox12.SelectedIndex) + 1 > 0 Then
 
             area_floor_back = area_floor_back + Val(ComboBox12.Text) * d(Val(ComboBox30.SelectedIndex) + 1, 1) * d(Val(ComboBox30.SelectedIndex) + 1, 2)
             area_floor_back_painting = area_floor_back_painting + Val(ComboBox12.Text) * (d(Val(ComboBox30.SelectedIndex) + 1, 1) * d(Val(ComboBox30.SelectedIndex) + 1, 2))
@@ -537,7 +535,7 @@ Partial Public Class Form1
             kk2 = kk2 + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox31.SelectedIndex) + 1 > 0 And v(Val(ComboBox31.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox13.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox31.SelectedIndex) + 1 > 0 And v(Val(ComboBox31.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox13.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox13.Text) * v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
@@ -550,7 +548,7 @@ Partial Public Class Form1
             kk2 = kk2 + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox32.SelectedIndex) + 1 > 0 And v(Val(ComboBox32.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox14.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox32.SelectedIndex) + 1 > 0 And v(Val(ComboBox32.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox14.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox14.Text) * v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
@@ -562,7 +560,7 @@ Partial Public Class Form1
             kk2 = kk2 + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox33.SelectedIndex) + 1 > 0 And v(Val(ComboBox33.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox15.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox33.SelectedIndex) + 1 > 0 And v(Val(ComboBox33.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox15.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox15.Text) * v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
@@ -574,7 +572,7 @@ Partial Public Class Form1
             kk2 = kk2 + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
 
         End If
-        If Val(ComboBox34.SelectedIndex) + 1 > 0 And v(Val(ComboBox34.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox16.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox34.SelectedIndex) + 1 > 0 And v(Val(ComboBox34.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox16.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox16.Text) * v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
@@ -587,7 +585,7 @@ Partial Public Class Form1
 
 
         End If
-        If Val(ComboBox35.SelectedIndex) + 1 > 0 And v(Val(ComboBox35.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox17.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox35.SelectedIndex) + 1 > 0 And v(Val(ComboBox35.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox17.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox17.Text) * v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox17.Text) * (v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2))
@@ -602,7 +600,7 @@ Partial Public Class Form1
 
         End If
 
-        If Val(ComboBox36.SelectedIndex) + 1 > 0 And v(Val(ComboBox36.SelectedIndex) + 1, 2) < previous_height And Val(ComboBox18.SelectedIndex) + 1 > 0 Then
+        If Val(ComboBox36.SelectedIndex) + 1 > 0 And v(Val(ComboBox36.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox18.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox18.Text) * v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2)
             kk2 = kk2 + Val(ComboBox18.Text) * (v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2))

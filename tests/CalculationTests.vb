@@ -13,8 +13,8 @@ Public Class CalculationTests
         RunUI(Sub()
                   NewDatabase()
                   Dim f = StartMain()
-                  Dim byKind = Enumerable.Range(1, 17).ToDictionary(Function(k) k, Function(k) String.Join(" ", Calculate(f, "1.2", k - 1).Concat(Calculate(f, "3", k - 1))))
-                  Dim groups = {({1, 17}), ({2, 5, 10}), ({3, 12, 13}), ({4}), ({6, 15}), ({7, 14}), ({8, 11, 16}), ({9})}
+                  Dim byKind = Enumerable.Range(1, 18).ToDictionary(Function(k) k, Function(k) String.Join(" ", Calculate(f, "1.2", k - 1).Concat(Calculate(f, "3", k - 1))))
+                  Dim groups = {({1, 17}), ({2, 5, 10}), ({3, 12, 13}), ({4}), ({6, 15, 18}), ({7, 14}), ({8, 11, 16}), ({9})}
                   For Each g In groups
                       Assert.All(g, Sub(k) Assert.Equal(byKind(g(0)), byKind(k)))
                   Next
@@ -64,7 +64,7 @@ Public Class CalculationTests
     End Sub
 
     <Fact>
-    Sub DoorTallerThanTheCladdingTakesOnlyItsLowerPart()
+    Sub DoorIsTakenOffUpToTheCladdingLine()
         RunUI(Sub()
                   NewDatabase()
                   Dim f = StartMain()
@@ -83,13 +83,17 @@ Public Class CalculationTests
                       Assert.Equal(("0.9", "2.1"), (sizes.TextBox1.Text, sizes.TextBox2.Text))
                   Next
                   Assert.Equal((0.9, 2.1, 0.9, 2.1), (d(1, 1), d(1, 2), v(1, 1), v(1, 2)))
-                  Dim without = Calculate(f, "1.5", 1)
+                  ' Cladding line, then what two doors take off cladding; paint loses the rest of them.
                   For Each door In {(f.ComboBox25, f.ComboBox7), (f.ComboBox31, f.ComboBox13)}
-                      door.Item1.SelectedIndex = 0
-                      door.Item2.SelectedIndex = 1
-                      Dim withDoors = Calculate(f, "1.5", 1)
-                      Assert.Equal(2.7, without(1) - withDoors(1), 6)
-                      Assert.Equal(3.78 - 2.7, without(2) - withDoors(2), 6)
+                      For Each c In {("1.5", 2.7), ("2.1", 3.78)}
+                          door.Item1.SelectedIndex = -1
+                          Dim without = Calculate(f, c.Item1, 1)
+                          door.Item1.SelectedIndex = 0
+                          door.Item2.SelectedIndex = 1
+                          Dim withDoors = Calculate(f, c.Item1, 1)
+                          Assert.Equal(c.Item2, without(1) - withDoors(1), 6)
+                          Assert.Equal(3.78 - c.Item2, without(2) - withDoors(2), 6)
+                      Next
                       door.Item1.SelectedIndex = -1
                   Next
               End Sub)

@@ -65,10 +65,13 @@ Public Class MainWindowTests
                   Fill(f, "20", "18", "3", "0.1")
                   f.Button1.PerformClick()
                   f.TextBox1.Text = "Room A"
+                  f.TextBox10.Text = "50"
                   Using boxes As New MsgBoxes()
                       f.Button2.PerformClick()
                       Assert.Equal({"تمت عملية الاضافة في قاعدة البيانات بنجاح"}, boxes.Shown)
                   End Using
+                  Dim row = f.DataSet1.Tables("totalq").Rows(0)
+                  Assert.Equal((50.0, 1.4336), (CDbl(row("wall_plaster_amount")), Math.Round(CDbl(row("wall_paint_amount")), 4)))
                   Assert.Equal("البند1من1", f.Label30.Text)
                   Assert.False(f.Button1.Enabled)
                   Assert.True(f.Button3.Enabled)

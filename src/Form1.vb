@@ -6,9 +6,9 @@ Partial Public Class Form1
         Dim j As Integer
         Dim area_three_dim As Double = 0
         Dim area_floor_back As Double = 0
-        Dim w1, w2, w3 As Double
+        Dim window_width, window_sill, window_height As Double
         Dim area_floor_front As Double = 0
-        Dim kk2 As Double = 0
+        Dim area_floor_front_painting As Double = 0
         Dim area_three_dim_painting As Double = 0
         Dim area_floor_back_painting As Double = 0
         Dim previous_height As Double = 0
@@ -323,11 +323,11 @@ Partial Public Class Form1
                     Ceiling_amount = Val(TextBox3.Text) - (Val(TextBox4.Text) - 0.48) * 0.12
                 End If
         End Select
-        ' Every choice of the list has a Case above. w1, w2, w3 and j are cleared here before
-        ' the window blocks reuse them.
-        w1 = 0
-        w2 = 0
-        w3 = 0
+        ' Every choice of the list has a Case above. window_width, window_sill, window_height and j
+        ' are cleared here before the window blocks reuse them.
+        window_width = 0
+        window_sill = 0
+        window_height = 0
         j = 0
         'calculating windows
 
@@ -337,115 +337,115 @@ Partial Public Class Form1
             j = Val(ComboBox1.Text)
             ' The window row is the list position plus one, so the list order must match the rows
             ' of w.
-            w1 = w(Val(ComboBox19.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox19.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox19.SelectedIndex) + 1, 3)
-            ' Column 3 of w is the lower edge of the opening (w2) and column 2 is its height (w3),
-            ' so w2 + w3 is the top edge. The validation loop compares that same sum with the room
-            ' height.
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox19.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox19.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox19.SelectedIndex) + 1, 3)
+            ' Column 3 of w is the lower edge of the opening (window_sill) and column 2 is its height
+            ' (window_height), so window_sill + window_height is the top edge. The validation loop
+            ' compares that same sum with the room height.
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
             ' A window that straddles the cladding line removes only the part below that line from
             ' cladding. For example, count 2, width 1.0, lower edge 0.9, height 1.2 and
             ' previous_height 1.2 give 2 × 0.3 × 1.0 = 0.6 off cladding, and the full 2 × 1.0 ×
             ' 1.2 = 2.4 off paint.
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
             ' An opening wholly above the cladding line takes nothing from cladding. In all three
             ' branches, paint loses the full opening area.
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
         End If
 
         If Val(ComboBox20.SelectedIndex) + 1 > 0 And Val(ComboBox2.SelectedIndex) + 1 > 0 Then
             j = Val(ComboBox2.Text)
-            w1 = w(Val(ComboBox20.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox20.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox20.SelectedIndex) + 1, 3)
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox20.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox20.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox20.SelectedIndex) + 1, 3)
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
 
         End If
         If Val(ComboBox21.SelectedIndex) + 1 > 0 And Val(ComboBox3.SelectedIndex) + 1 > 0 Then
             j = Val(ComboBox3.Text)
-            w1 = w(Val(ComboBox21.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox21.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox21.SelectedIndex) + 1, 3)
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox21.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox21.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox21.SelectedIndex) + 1, 3)
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
         End If
         If Val(ComboBox22.SelectedIndex) + 1 > 0 And Val(ComboBox4.SelectedIndex) + 1 > 0 Then
             j = Val(ComboBox4.Text)
-            w1 = w(Val(ComboBox22.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox22.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox22.SelectedIndex) + 1, 3)
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox22.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox22.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox22.SelectedIndex) + 1, 3)
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
         End If
         If Val(ComboBox23.SelectedIndex) + 1 > 0 And Val(ComboBox5.SelectedIndex) + 1 > 0 Then
             j = Val(ComboBox5.Text)
-            w1 = w(Val(ComboBox23.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox23.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox23.SelectedIndex) + 1, 3)
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox23.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox23.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox23.SelectedIndex) + 1, 3)
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
         End If
         If Val(ComboBox24.SelectedIndex) + 1 > 0 And Val(ComboBox6.SelectedIndex) + 1 > 0 Then
             j = Val(ComboBox6.Text)
-            w1 = w(Val(ComboBox24.SelectedIndex) + 1, 1)
-            w3 = w(Val(ComboBox24.SelectedIndex) + 1, 2)
-            w2 = w(Val(ComboBox24.SelectedIndex) + 1, 3)
-            If previous_height >= w2 + w3 Then
-                area_three_dim = area_three_dim + j * w1 * w3
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            window_width = w(Val(ComboBox24.SelectedIndex) + 1, 1)
+            window_height = w(Val(ComboBox24.SelectedIndex) + 1, 2)
+            window_sill = w(Val(ComboBox24.SelectedIndex) + 1, 3)
+            If previous_height >= window_sill + window_height Then
+                area_three_dim = area_three_dim + j * window_width * window_height
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height < w2 + w3 And previous_height > w2 Then
-                area_three_dim = area_three_dim + j * (previous_height - w2) * w1
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height < window_sill + window_height And previous_height > window_sill Then
+                area_three_dim = area_three_dim + j * (previous_height - window_sill) * window_width
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
-            If previous_height <= w2 Then
-                area_three_dim_painting = area_three_dim_painting + j * w1 * w3
+            If previous_height <= window_sill Then
+                area_three_dim_painting = area_three_dim_painting + j * window_width * window_height
             End If
         End If
         'end of windows calculation
@@ -530,72 +530,72 @@ Partial Public Class Form1
         If Val(ComboBox31.SelectedIndex) + 1 > 0 And v(Val(ComboBox31.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox13.SelectedIndex) + 1 > 0 Then
 
             ' Doors from v follow the same rule as those from d, but their paint deduction
-            ' collects in kk2 instead of area_floor_back_painting.
+            ' collects in area_floor_front_painting instead of area_floor_back_painting.
             area_floor_front = area_floor_front + Val(ComboBox13.Text) * previous_height * v(Val(ComboBox31.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox31.SelectedIndex) + 1 > 0 And v(Val(ComboBox31.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox13.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox13.Text) * v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox13.Text) * (v(Val(ComboBox31.SelectedIndex) + 1, 1) * v(Val(ComboBox31.SelectedIndex) + 1, 2))
 
         End If
 
         If Val(ComboBox32.SelectedIndex) + 1 > 0 And v(Val(ComboBox32.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox14.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox14.Text) * previous_height * v(Val(ComboBox32.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox32.SelectedIndex) + 1 > 0 And v(Val(ComboBox32.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox14.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox14.Text) * v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox14.Text) * (v(Val(ComboBox32.SelectedIndex) + 1, 1) * v(Val(ComboBox32.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox33.SelectedIndex) + 1 > 0 And v(Val(ComboBox33.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox15.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox15.Text) * previous_height * v(Val(ComboBox33.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox33.SelectedIndex) + 1 > 0 And v(Val(ComboBox33.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox15.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox15.Text) * v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox15.Text) * (v(Val(ComboBox33.SelectedIndex) + 1, 1) * v(Val(ComboBox33.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox34.SelectedIndex) + 1 > 0 And v(Val(ComboBox34.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox16.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox16.Text) * previous_height * v(Val(ComboBox34.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox34.SelectedIndex) + 1 > 0 And v(Val(ComboBox34.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox16.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox16.Text) * v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox16.Text) * (v(Val(ComboBox34.SelectedIndex) + 1, 1) * v(Val(ComboBox34.SelectedIndex) + 1, 2))
 
         End If
         If Val(ComboBox35.SelectedIndex) + 1 > 0 And v(Val(ComboBox35.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox17.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox17.Text) * previous_height * v(Val(ComboBox35.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox17.Text) * (v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox17.Text) * (v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2))
 
 
         End If
         If Val(ComboBox35.SelectedIndex) + 1 > 0 And v(Val(ComboBox35.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox17.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox17.Text) * v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox17.Text) * (v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox17.Text) * (v(Val(ComboBox35.SelectedIndex) + 1, 1) * v(Val(ComboBox35.SelectedIndex) + 1, 2))
 
 
         End If
         If Val(ComboBox36.SelectedIndex) + 1 > 0 And v(Val(ComboBox36.SelectedIndex) + 1, 2) > previous_height And Val(ComboBox18.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox18.Text) * previous_height * v(Val(ComboBox36.SelectedIndex) + 1, 1)
-            kk2 = kk2 + Val(ComboBox18.Text) * (v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox18.Text) * (v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2))
 
 
         End If
@@ -603,7 +603,7 @@ Partial Public Class Form1
         If Val(ComboBox36.SelectedIndex) + 1 > 0 And v(Val(ComboBox36.SelectedIndex) + 1, 2) <= previous_height And Val(ComboBox18.SelectedIndex) + 1 > 0 Then
 
             area_floor_front = area_floor_front + Val(ComboBox18.Text) * v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2)
-            kk2 = kk2 + Val(ComboBox18.Text) * (v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2))
+            area_floor_front_painting = area_floor_front_painting + Val(ComboBox18.Text) * (v(Val(ComboBox36.SelectedIndex) + 1, 1) * v(Val(ComboBox36.SelectedIndex) + 1, 2))
 
 
         End If
@@ -620,7 +620,7 @@ Partial Public Class Form1
         Else
             ' For all other choices, paint is the wall area minus net cladding minus the full area
             ' of every chosen window and door.
-            Wall_Paint_amount = Wall_Paint_amount - Skirting_Cadding_amount - area_three_dim_painting - area_floor_back_painting - kk2
+            Wall_Paint_amount = Wall_Paint_amount - Skirting_Cadding_amount - area_three_dim_painting - area_floor_back_painting - area_floor_front_painting
         End If
         'print in the text boxes the consequent results:
         TextBox6.Text = floor_amount * Val(ComboBox38.Text)
@@ -633,7 +633,7 @@ Partial Public Class Form1
         area_three_dim = 0
         area_floor_back = 0
         area_floor_front = 0
-        kk2 = 0
+        area_floor_front_painting = 0
         area_floor_back_painting = 0
         area_three_dim_painting = 0
         item_area = 0

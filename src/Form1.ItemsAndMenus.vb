@@ -92,12 +92,10 @@ Partial Public Class Form1
 
             Dim p As String
             Dim q As String
-            Dim r As String
 
             Dim cmd As New OleDbCommand
             Dim Conn As OleDbConnection
             Dim Dad As OleDbDataAdapter
-            Dim Dirt As String
             Conn = New OleDbConnection(ConStr)
             cmd.Connection = Conn
             cmd.CommandType = CommandType.Text
@@ -106,37 +104,33 @@ Partial Public Class Form1
 
             p = "INSERT INTO totalq(item_title,item_repetion,area,circumference,height,floor_kind,floor_amount,"
             q = "ceiling_kind,ceiling_amount,wall_plaster_amount,wall_paint_amount,SkirtingorCadding_kind,SkirtingorCadding_amount"
-            r = ""
-            Dirt = ")"
-            Dim r1, r2, a1, a2, s2, s3 As String
+            Dim r1, r2, a1, a2 As String
 
             r1 = "values (?,?,?,"
             r2 = "?,?,?,?,"
             a1 = "?,?,?,?,?,"
             a2 = "? "
-            s2 = ""
-            s3 = ")"
 
             ' The pieces join into 13 columns (7 in p, 6 in q) and 13 placeholders (3+4+5+1 from
             ' r1, r2, a1 and a2). OleDb binds "?" by position, not by name, so the AddWithValue
             ' calls below must stay in the column order of p and q. Adding a column means adding a
             ' placeholder and a parameter in the same slot.
-            cmd.CommandText = p + q + r + Dirt + r1 + r2 + a1 + a2 + s2 + s3
+            cmd.CommandText = p + q + ")" + r1 + r2 + a1 + a2 + ")"
             ' Every value is sent as trimmed text. The first parameter fills item_title, the
             ' second item_repetion, and so on down the column list.
-            cmd.Parameters.AddWithValue("?", Trim(TextBox1.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(ComboBox38.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox3.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox4.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox5.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(ComboBox37.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox6.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(ComboBox40.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox7.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox10.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox8.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(ComboBox41.Text).ToString)
-            cmd.Parameters.AddWithValue("?", Trim(TextBox2.Text).ToString)
+            cmd.Parameters.AddWithValue("?", Trim(TextBox1.Text))
+            cmd.Parameters.AddWithValue("?", Trim(ComboBox38.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox3.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox4.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox5.Text))
+            cmd.Parameters.AddWithValue("?", Trim(ComboBox37.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox6.Text))
+            cmd.Parameters.AddWithValue("?", Trim(ComboBox40.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox7.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox10.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox8.Text))
+            cmd.Parameters.AddWithValue("?", Trim(ComboBox41.Text))
+            cmd.Parameters.AddWithValue("?", Trim(TextBox2.Text))
 
             ' The insert has to complete before the data set is cleared and refilled below.
             Try
@@ -248,9 +242,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CementTiles20202CmToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CementTiles20202CmToolStripMenuItem.Click
-        required_1 = " ,floor_kind AS  [نوع تشطيب الارضية], floor_amount  AS [الكمية] "
-        required_2 = "  floor_amount   )  "
-
         required_1 = " ,floor_kind AS  [نوع تشطيب الارضية], floor_amount  AS [الكمية] "
         required_2 = "  floor_amount   )  "
 
@@ -691,20 +682,16 @@ Partial Public Class Form1
 
             Dim cmd As New OleDbCommand
             Dim Conn As OleDbConnection
-            Dim Dad As OleDbDataAdapter
-            Dim Dirt As String
             Conn = New OleDbConnection(ConStr)
             cmd.Connection = Conn
             cmd.CommandType = CommandType.Text
-            Dad = New OleDbDataAdapter(SQlstr, Conn)
 
 
             Conn.Open()
 
             ' "delete * from" is the Access (Jet) form of DELETE. With no WHERE clause it empties
             ' totalq entirely.
-            Dirt = "delete * from totalq "
-            cmd.CommandText = Dirt
+            cmd.CommandText = "delete * from totalq "
             cmd.ExecuteNonQuery()
             Conn.Close()
 

@@ -1,5 +1,5 @@
 ' The rules of Button1 that the calculation rests on, with the window and door sizes entered
-' on their forms (jobs J12-J14).
+' on their forms.
 Public Class CalculationTests
 
     Private Shared Function Calculate(ByVal f As Form1, ByVal skirtingHeight As String, ByVal skirting As Integer) As Double()

@@ -1,5 +1,5 @@
-' Jobs J12 and J15-J19: window presets, levels, AutoCAD drawing, how to begin, about and
-' masonry estimating, from the main window's menus.
+' Window presets, levels, AutoCAD drawing, how to begin, about and masonry estimating, from the
+' main window's menus.
 Public Class FormsTests
 
     <Fact>

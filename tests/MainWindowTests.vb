@@ -1,4 +1,4 @@
-' Jobs J1-J6: start, calculate, save, new item, delete and browse, through Form1's buttons.
+' Start, calculate, save, new item, delete and browse, through Form1's buttons.
 Public Class MainWindowTests
 
     <Fact>

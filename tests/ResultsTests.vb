@@ -1,4 +1,4 @@
-' Jobs J7-J11: results by finish kind, search, open, clean and backup, through Form1's menus.
+' Results by finish kind, search, open, clean and backup, through Form1's menus.
 Public Class ResultsTests
 
     ' Two granite floors and a carpet; the first has skirting kind 2 and ceiling kind 3.
